@@ -82,7 +82,7 @@ Namespace My
         
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("""ON""")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("ON")>  _
         Public Property BuzzerOnOffSetting() As String
             Get
                 Return CType(Me("BuzzerOnOffSetting"),String)
