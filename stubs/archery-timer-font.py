@@ -2,7 +2,7 @@
 # Archery Timer from DSEG7 Classic Bold (Debian's fonts-dseg) and installs it for the user.
 # Its line is 0.9 em tall, so that Mono draws the seconds inside Form1's labels, and its digits
 # are narrowed to half width, so that END's two digits fit their box.
-# Run: fontforge -lang=py -script stubs/archery-timer-font.py
+# Run: /usr/bin/python3 stubs/archery-timer-font.py (Debian's python3, which has python3-fontforge)
 import os
 import fontforge
 import psMat
