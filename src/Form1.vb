@@ -128,9 +128,10 @@ Public Class Form1
         End If
 
 
-        ' Keeps Ends within two digits. End 99 advances to 100 and is reset to 0 here.
+        ' Keeps Ends within two digits. End 99 advances to 100 and is reset to 1 here.
         If Ends = 100 Then
-            Ends = 0
+            Ends = 1
+            RichTextBox1.Text = Format(Ends, "00")
         End If
 
 

@@ -51,8 +51,8 @@ Public Class TimerRuleTests
                 Tick(timer.Timer1)
                 Tick(timer.Timer1)
                 Tick(timer.Timer1)
-                Assert.Equal("100", timer.RichTextBox1.Text)
-                Assert.Equal(0, Ends)
+                Assert.Equal("01", timer.RichTextBox1.Text)
+                Assert.Equal(1, Ends)
                 timer.Button1.PerformClick()
             End Sub)
     End Sub
