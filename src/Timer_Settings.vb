@@ -6,11 +6,11 @@ Public Class Timer_Settings
     Private Sub Timer_Settings_Startup_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         Me.KeyPreview = True
 
-        Shape1.Location = New Point(Me.Location)
-        Shape1.Size = New Size(Me.Size)
+        Shape1.Location = Me.Location
+        Shape1.Size = Me.Size
 
-        Shape2.Size = New Size(Form1.Size)
-        Shape2.Location = New Point(Form1.Location)
+        Shape2.Size = Form1.Size
+        Shape2.Location = Form1.Location
 
         ' Confines the mouse to the dialog's bounds as captured at load; moving the dialog does
         ' not update them.
