@@ -35,7 +35,7 @@ Partial Class Form1
         Me.End_Label = New System.Windows.Forms.Label
         Me.ArcherUp_Display = New System.Windows.Forms.Label
         Me.RichTextBox1 = New System.Windows.Forms.RichTextBox
-        Me.Return_to_Shoot = New System.Windows.Forms.Button
+        Me.Exit_Button = New System.Windows.Forms.Button
         Me.Button1 = New System.Windows.Forms.Button
         Me.Clear_Button = New System.Windows.Forms.Button
         Me.Open_Setup = New System.Windows.Forms.Button
@@ -158,17 +158,17 @@ Partial Class Form1
         Me.RichTextBox1.Text = "00"
         Me.RichTextBox1.WordWrap = False
         '
-        'Return_to_Shoot
+        'Exit_Button
         '
-        Me.Return_to_Shoot.BackColor = System.Drawing.Color.Blue
-        Me.Return_to_Shoot.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Return_to_Shoot.ForeColor = System.Drawing.Color.White
-        Me.Return_to_Shoot.Location = New System.Drawing.Point(884, 720)
-        Me.Return_to_Shoot.Name = "Return_to_Shoot"
-        Me.Return_to_Shoot.Size = New System.Drawing.Size(120, 27)
-        Me.Return_to_Shoot.TabIndex = 32
-        Me.Return_to_Shoot.Text = "EXIT"
-        Me.Return_to_Shoot.UseVisualStyleBackColor = False
+        Me.Exit_Button.BackColor = System.Drawing.Color.Blue
+        Me.Exit_Button.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Exit_Button.ForeColor = System.Drawing.Color.White
+        Me.Exit_Button.Location = New System.Drawing.Point(884, 720)
+        Me.Exit_Button.Name = "Exit_Button"
+        Me.Exit_Button.Size = New System.Drawing.Size(120, 27)
+        Me.Exit_Button.TabIndex = 32
+        Me.Exit_Button.Text = "EXIT"
+        Me.Exit_Button.UseVisualStyleBackColor = False
         '
         'Button1
         '
@@ -221,7 +221,7 @@ Partial Class Form1
         Me.ClientSize = New System.Drawing.Size(1016, 760)
         Me.ControlBox = False
         Me.Controls.Add(Me.Open_Setup)
-        Me.Controls.Add(Me.Return_to_Shoot)
+        Me.Controls.Add(Me.Exit_Button)
         Me.Controls.Add(Me.Button1)
         Me.Controls.Add(Me.Clear_Button)
         Me.Controls.Add(Me.RichTextBox1)
@@ -252,7 +252,7 @@ Partial Class Form1
     Friend WithEvents End_Label As System.Windows.Forms.Label
     Friend WithEvents ArcherUp_Display As System.Windows.Forms.Label
     Friend WithEvents RichTextBox1 As System.Windows.Forms.RichTextBox
-    Friend WithEvents Return_to_Shoot As System.Windows.Forms.Button
+    Friend WithEvents Exit_Button As System.Windows.Forms.Button
     Friend WithEvents Button1 As System.Windows.Forms.Button
     Friend WithEvents Clear_Button As System.Windows.Forms.Button
     Friend WithEvents Open_Setup As System.Windows.Forms.Button

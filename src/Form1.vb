@@ -160,7 +160,7 @@ Public Class Form1
         SecondsLeft = SecondsLeft - 1
     End Sub
 
-    Private Sub Return_to_Shoot_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Return_to_Shoot.Click
+    Private Sub Exit_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Exit_Button.Click
         ' Settings must be saved before End, because End stops the program at once without raising
         ' the form closing events.
         SaveSettings()
